@@ -22,7 +22,7 @@ Public Class BELVOZOLauncher
 
 
     Private Sub admin_panel_login_Click(sender As Object, e As EventArgs) Handles admin_panel_login.Click
-        GarleTixPanel.ShowDialog()
+        login_admin.ShowDialog()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)

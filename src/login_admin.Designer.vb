@@ -154,7 +154,6 @@ Partial Class login_admin
         Me.btn_login.BackColor = System.Drawing.Color.Transparent
         Me.btn_login.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btn_login.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btn_login.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btn_login.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_login.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold)
         Me.btn_login.ForeColor = System.Drawing.Color.Gray

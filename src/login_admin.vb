@@ -8,7 +8,7 @@ Public Class login_admin
             timer_false.Stop()
             progress_false.Hide()
             failed_lable.Hide()
-            Me.Hide()
+            Me.Close()
         End If
     End Sub
 
@@ -30,7 +30,7 @@ Public Class login_admin
 
             timer_progress.Stop()
             ' The form hides before the launcher's next step starts.
-            Me.Hide()
+            Me.Close()
             My.Forms.BELVOZOLauncher.timer_blue.Start()
         End If
     End Sub
@@ -64,7 +64,7 @@ Public Class login_admin
             timer_false.Stop()
             progress_false.Hide()
             failed_lable.Hide()
-            Me.Hide()
+            Me.Close()
         End If
     End Sub
 
@@ -88,7 +88,7 @@ Public Class login_admin
                 If MsgBox("Insert username and password first!", MsgBoxStyle.RetryCancel, "BELVOZOLauncher") = MsgBoxResult.Retry Then
 
                 Else
-                    Me.Hide()
+                    Me.Close()
                 End If
             Else
                 process_lable.Show()
