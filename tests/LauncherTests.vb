@@ -1,5 +1,3 @@
-Imports System.Threading.Tasks
-
 Public Class LauncherTests
     Inherits LauncherTest
 

@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
-Imports System.Threading.Tasks
 
 ''' <summary>Drives the program's forms on the test's thread, as its own message loops would.</summary>
 Friend Module Ui
