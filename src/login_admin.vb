@@ -8,6 +8,11 @@ Public Class login_admin
             timer_false.Stop()
             progress_false.Hide()
             failed_lable.Hide()
+            process_lable.Hide()
+            progress_connect.Value = 0
+            progress_false.Value = 0
+            txtUsername.Show()
+            txtPassword.Show()
             Me.Close()
         End If
     End Sub
@@ -64,12 +69,17 @@ Public Class login_admin
             timer_false.Stop()
             progress_false.Hide()
             failed_lable.Hide()
+            process_lable.Hide()
+            progress_connect.Value = 0
+            progress_false.Value = 0
+            txtUsername.Show()
+            txtPassword.Show()
             Me.Close()
         End If
     End Sub
 
     Private Sub btn_login_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_login.Click
-        If txtUsername.Text = "launcheradmin" And txtPassword.Text = "PASSWORD_PLACEHOLDER" Then
+        If txtUsername.Text = My.Settings.AdminUsername And txtPassword.Text = My.Settings.AdminPassword Then
 
             failed_lable.Hide()
             process_lable.Show()

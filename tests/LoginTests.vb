@@ -3,6 +3,12 @@ Public Class LoginTests
 
     Private ReadOnly login As GarleTix.login_admin = GarleTix.My.Forms.login_admin
 
+    Public Sub New()
+        ' Another admin account than src/App.config's: login_admin checks the one in the settings.
+        GarleTix.My.Settings("AdminUsername") = "testadmin"
+        GarleTix.My.Settings("AdminPassword") = "test-password"
+    End Sub
+
     Private Sub TryLogin(username As String, password As String)
         login.txtUsername.Text = username
         login.txtPassword.Text = password
@@ -13,7 +19,7 @@ Public Class LoginTests
     Sub Right_credentials_connect_in_the_dialog_then_fill_the_launcher_bar()
         InDialog(launcher.admin_panel_login, login,
             Async Function()
-                TryLogin("launcheradmin", "PASSWORD_PLACEHOLDER")
+                TryLogin("testadmin", "test-password")
                 Assert.True(login.process_lable.Visible AndAlso login.progress_connect.Visible)
                 Assert.False(login.txtUsername.Visible OrElse login.btn_login.Visible)
                 Assert.False(Await Until(Function() Not login.Visible, 20))
@@ -68,15 +74,16 @@ Public Class LoginTests
 
     <Fact>
     Sub X_and_exit_ask_first_then_cancel_keeps_and_ok_stops_resets_and_hides_the_dialog()
-        For Each exitWay In {(login.btn_close, "PASSWORD_PLACEHOLDER"), (login.button_back, "wrong")}
+        For Each exitWay In {(login.btn_close, "test-password"), (login.button_back, "wrong")}
             InDialog(launcher.admin_panel_login, login,
                 Async Function()
-                    TryLogin("launcheradmin", exitWay.Item2)
+                    TryLogin("testadmin", exitWay.Item2)
                     Dim message = AnswerNextBox(DialogResult.Cancel)
                     exitWay.Item1.PerformClick()
                     Assert.StartsWith("Are you sure you want to quit?", message.Value)
                     Await Task.Delay(500)
                     Assert.True(login.Visible AndAlso (login.timer_progress.Enabled OrElse login.timer_false.Enabled))
+                    Assert.True(Await Until(Function() login.progress_connect.Value + login.progress_false.Value > 0, 6))
 
                     AnswerNextBox(DialogResult.OK)
                     exitWay.Item1.PerformClick()
@@ -85,8 +92,9 @@ Public Class LoginTests
                 End Function)
             InDialog(launcher.admin_panel_login, login,
                 Async Function()
-                    Assert.True(login.btn_login.Visible)
-                    Assert.False(login.progress_connect.Visible OrElse login.progress_false.Visible OrElse login.failed_lable.Visible)
+                    Assert.True(login.btn_login.Visible AndAlso login.txtUsername.Visible AndAlso login.txtPassword.Visible)
+                    Assert.False(login.progress_connect.Visible OrElse login.progress_false.Visible OrElse login.failed_lable.Visible OrElse login.process_lable.Visible)
+                    Assert.Equal(0, login.progress_connect.Value + login.progress_false.Value)
                     Await Task.Yield()
                 End Function)
         Next
